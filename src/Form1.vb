@@ -31,7 +31,7 @@ Public Class Form1
         Dim RESX As System.Resources.ResXResourceSet = Nothing
 
         '----------------------------------------------------------------
-        If File.Exists("resources.resx") Then
+        If File.Exists("Resources.resx") Then
             ' The path is relative to the current working directory, not the executable's folder.
             RESX = New System.Resources.ResXResourceSet("Resources.resx")
             strName = RESX.GetString("txtName")

@@ -1,0 +1,3 @@
+Public Class frmDisplayScript
+
+End Class
