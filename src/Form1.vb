@@ -141,11 +141,19 @@ Public Class Form1
     End Sub
 
     Private Sub SaveSettings()
-
+        SaveSetting("Idea Goldmine", "Settings", "txtWhatSkills", txtWhatSkills.Text)
+        SaveSetting("Idea Goldmine", "Settings", "txtWhatProblemsSolve", txtWhatProblemsSolve.Text)
+        SaveSetting("Idea Goldmine", "Settings", "txtFavoriteHobbies", txtFavoriteHobbies.Text)
+        SaveSetting("Idea Goldmine", "Settings", "txtOtherPeopleGoodAt", txtOtherPeopleGoodAt.Text)
+        SaveSetting("Idea Goldmine", "Settings", "txtSetbacksOvercome", txtSetbacksOvercome.Text)
     End Sub
 
     Private Sub RestoreSettings()
-
+        txtWhatSkills.Text = GetSetting("Idea Goldmine", "Settings", "txtWhatSkills", "")
+        txtWhatProblemsSolve.Text = GetSetting("Idea Goldmine", "Settings", "txtWhatProblemsSolve", "")
+        txtFavoriteHobbies.Text = GetSetting("Idea Goldmine", "Settings", "txtFavoriteHobbies", "")
+        txtOtherPeopleGoodAt.Text = GetSetting("Idea Goldmine", "Settings", "txtOtherPeopleGoodAt", "")
+        txtSetbacksOvercome.Text = GetSetting("Idea Goldmine", "Settings", "txtSetbacksOvercome", "")
     End Sub
 
 

@@ -116,6 +116,24 @@ Public Class Form1Tests
         frm.Dispose()
     End Sub
 
+    ' Form1_FormClosing ends the process, so the answers are saved by the call it makes.
+    <Fact>
+    Public Sub Answers_SavedOnClosing_AreRestoredAtNextStart()
+        Dim frm = LoadForm1(True, True, True)
+        Dim boxes = Function(f As Form1) {f.txtWhatSkills, f.txtWhatProblemsSolve, f.txtFavoriteHobbies, f.txtOtherPeopleGoodAt, f.txtSetbacksOvercome}
+        Dim answers = {"Skills " & Guid.NewGuid().ToString(), "Problems", "", "Good at", "Setbacks"}
+        For i = 0 To 4
+            boxes(frm)(i).Text = answers(i)
+        Next
+        GetType(Form1).GetMethod("SaveSettings", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, Nothing)
+        frm.Dispose()
+
+        Dim frmNext = LoadForm1(True, True, True)
+
+        Assert.Equal(answers, boxes(frmNext).Select(Function(box) box.Text).ToArray())
+        frmNext.Dispose()
+    End Sub
+
     <Fact>
     Public Sub GetStringOccurences_CountsCaseInsensitivelyWithoutOverlap()
         Using frm As New Form1
