@@ -53,15 +53,15 @@ Public Class Form1Tests
         Assert.Equal(bottom, frm.picBottomAd.Visible)
         Assert.Equal(left, frm.picLeftAd.Visible)
         Assert.Equal(right, frm.picRightAd.Visible)
-        Dim shown = {frm.picBottomAd, frm.picLeftAd, frm.picRightAd}.Where(Function(pic) pic.Visible).Select(Function(pic) pic.Bounds).ToList()
+        Dim shown = {frm.picBottomAd, frm.picLeftAd, frm.picRightAd}.Where(Function(pic) pic.Visible)
         For Each banner In shown
-            Assert.False(banner.IntersectsWith(frm.pnlMain.Bounds), $"{banner} covers the panel {frm.pnlMain.Bounds}")
-            Assert.NotNull(frm.Controls.OfType(Of PictureBox).First(Function(pic) pic.Bounds = banner).Image)
+            Assert.NotNull(banner.Image)
+            Assert.False(banner.Bounds.IntersectsWith(frm.pnlMain.Bounds), $"{banner.Name} covers the panel")
         Next
-        shown.Add(frm.pnlMain.Bounds)
-        Assert.InRange(shown.Min(Function(part) part.Left), 0, 20)
-        Assert.InRange(frm.Width - shown.Max(Function(part) part.Right), 0, 40)
-        Assert.InRange(frm.Height - shown.Max(Function(part) part.Bottom), 0, 60)
+        Dim parts = shown.Select(Function(pic) pic.Bounds).Append(frm.pnlMain.Bounds).ToList()
+        Assert.InRange(parts.Min(Function(part) part.Left), 0, 20)
+        Assert.InRange(frm.Width - parts.Max(Function(part) part.Right), 0, 40)
+        Assert.InRange(frm.Height - parts.Max(Function(part) part.Bottom), 0, 60)
         frm.Dispose()
     End Sub
 
