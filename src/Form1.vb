@@ -157,7 +157,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
+    Private Sub btnGenerate_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
         Dim frm As New frmDisplayScript
         ' Each question label is followed by its trimmed answer, with a blank line between every
         ' part.

@@ -74,7 +74,7 @@ Public Class Form1Tests
         frm.txtOtherPeopleGoodAt.Text = "Patience"
         frm.txtSetbacksOvercome.Text = "Job loss"
 
-        frm.btnCalculate.PerformClick()
+        frm.btnGenerate.PerformClick()
 
         Dim script = Application.OpenForms.OfType(Of frmDisplayScript).Last()
         Assert.Equal(String.Join(vbCrLf & vbCrLf, {
@@ -86,7 +86,7 @@ Public Class Form1Tests
         script.Dispose()
 
         frm.txtFavoriteHobbies.Text = "   "
-        frm.btnCalculate.PerformClick()
+        frm.btnGenerate.PerformClick()
 
         script = Application.OpenForms.OfType(Of frmDisplayScript).Last()
         Assert.Contains("Fixing bikes" & vbCrLf & vbCrLf & "What are your favorite hobbies?" & vbCrLf & vbCrLf & "What do other people", script.txtScript.Text)
