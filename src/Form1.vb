@@ -246,8 +246,6 @@ Public Class Form1
         Using stream As Stream = System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(resourceName)
             Using fileStream As New FileStream(strDestinationFilename, FileMode.Create, FileAccess.Write)
                 stream.CopyTo(fileStream)
-                ' Leaving inside the Using blocks still disposes both streams.
-                Exit Sub
             End Using
         End Using
     End Sub
